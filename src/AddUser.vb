@@ -7,11 +7,10 @@ Public Class AddUser
     ' Global Variables Defined
     Dim UserRegex As Regex = New Regex("^[a-zA-Z0-9_-]{5,10}$")
     ''' <summary>
-    ''' Passwords must be 8 to 10 characters from lowercase letters, digits, underscore and hyphen,
-    ''' so uppercase never matches. The text boxes cap input at 10, the same as the upper bound
-    ''' here.
+    ''' Passwords must be 8 to 10 characters from letters, digits, underscore and hyphen. The text
+    ''' boxes cap input at 10, the same as the upper bound here.
     ''' </summary>
-    Dim PwdRegex As Regex = New Regex("^[a-z0-9_-]{8,10}$")
+    Dim PwdRegex As Regex = New Regex("^[a-zA-Z0-9_-]{8,10}$")
     Dim userform As UserMgmt = New UserMgmt()
     Dim log As Logger = New Logger()
     Dim strsrcftp As String = ""
@@ -46,35 +45,33 @@ Public Class AddUser
                                             MessageBox.Show("Please complete the required fields..", "Authentication Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                                         Else
-                                            ' An existing UD.dat is only deleted in this branch,
-                                            ' and nothing is written. New credentials are written
-                                            ' on a later Save, once the file is absent.
+                                            ' An existing UD.dat is deleted first, then the new credentials are
+                                            ' written and encrypted.
                                             If File.Exists(strsrcftp) Then
                                                 File.Delete(strsrcftp)
-                                            Else
-                                                Dim fs As FileStream = New FileStream(strsrcftp, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
-                                                Using sw As StreamWriter = New StreamWriter(fs)
-                                                    ' The content is stored as "username,password".
-                                                    ' Neither regex allows a comma, so the first comma
-                                                    ' always separates the two values.
-                                                    sw.Write(Usernametxt.Text & "," & passwordtxt.Text)
-                                                End Using
+                                            End If
+                                            Dim fs As FileStream = New FileStream(strsrcftp, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
+                                            Using sw As StreamWriter = New StreamWriter(fs)
+                                                ' The content is stored as "username,password".
+                                                ' Neither regex allows a comma, so the first comma
+                                                ' always separates the two values.
+                                                sw.Write(Usernametxt.Text & "," & passwordtxt.Text)
+                                            End Using
 
-                                                ' The Using block above disposes the writer, which
-                                                ' also closes the FileStream, so the file is
-                                                ' complete before encryption runs.
-                                                Dim resp As String = encrypt.Encrypt_File()
-                                                ' Only "1" counts as success. Any other response
-                                                ' leaves this form open without a message.
-                                                If resp = "1" Then
-                                                    MessageBox.Show("User added Successfully", "Info")
-                                                    log.CreateLogFile("Add User    : ", "INFO : User added Successfully")
-                                                    Me.Dispose()
-                                                    ' This opens the My.Forms default Main instance, not
-                                                    ' the local mainform.
-                                                    My.Forms.Main.Show()
-                                                    My.Forms.Main.Keybtn.Enabled = True
-                                                End If
+                                            ' The Using block above disposes the writer, which
+                                            ' also closes the FileStream, so the file is
+                                            ' complete before encryption runs.
+                                            Dim resp As String = encrypt.Encrypt_File()
+                                            ' Only "1" counts as success. Any other response
+                                            ' leaves this form open without a message.
+                                            If resp = "1" Then
+                                                MessageBox.Show("User added Successfully", "Info")
+                                                log.CreateLogFile("Add User    : ", "INFO : User added Successfully")
+                                                Me.Dispose()
+                                                ' This opens the My.Forms default Main instance, not
+                                                ' the local mainform.
+                                                My.Forms.Main.Show()
+                                                My.Forms.Main.Keybtn.Enabled = True
                                             End If
 
                                         End If

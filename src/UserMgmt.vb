@@ -66,6 +66,8 @@ Public Class UserMgmt
         ' value(1) is the second non-empty field of the last row parsed.
         Dim usr As New ModifyUser(Usernamelbl.Text, value(1))
         usr.ShowDialog()
+        ' Read the user file again, so that a later change starts from the new password.
+        UserMgmt_Load(sender, e)
     End Sub
 
     Private Sub closebtn_Click(sender As Object, e As EventArgs) Handles closebtn.Click
