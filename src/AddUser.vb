@@ -45,8 +45,8 @@ Public Class AddUser
                                             MessageBox.Show("Please complete the required fields..", "Authentication Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                                         Else
-                                            ' An existing UD.dat is deleted first, then the new credentials are
-                                            ' written and encrypted.
+                                            ' An existing UD.dat is deleted first, then the new
+                                            ' credentials are written and encrypted.
                                             If File.Exists(strsrcftp) Then
                                                 File.Delete(strsrcftp)
                                             End If

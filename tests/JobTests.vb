@@ -17,8 +17,8 @@ Public Class JobTests
         AnswerDialog("Key Injection Tool",
                Sub(f)
                    Assert.Same(Global.KeyInjectionTool.My.Forms.Main, f)
-                   Assert.False(Global.KeyInjectionTool.My.Forms.Main.Keybtn.Enabled)
-                   ClickAndAnswer(Global.KeyInjectionTool.My.Forms.Main.Aboutbtn, "About Key Injection Tool",
+                   Assert.False(DirectCast(f, Main).Keybtn.Enabled)
+                   ClickAndAnswer(DirectCast(f, Main).Aboutbtn, "About Key Injection Tool",
                                   Sub(a)
                                       Assert.NotNull(DirectCast(a, About).PictureBox1.Image)
                                       a.Close()
