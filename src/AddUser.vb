@@ -63,7 +63,7 @@ Public Class AddUser
                                             ' complete before encryption runs.
                                             Dim resp As String = encrypt.Encrypt_File()
                                             ' Only "1" counts as success. Any other response
-                                            ' leaves this form open without a message.
+                                            ' leaves this form open with an error message.
                                             If resp = "1" Then
                                                 MessageBox.Show("User added Successfully", "Info")
                                                 log.CreateLogFile("Add User    : ", "INFO : User added Successfully")
@@ -72,6 +72,8 @@ Public Class AddUser
                                                 ' the local mainform.
                                                 My.Forms.Main.Show()
                                                 My.Forms.Main.Keybtn.Enabled = True
+                                            Else
+                                                MessageBox.Show("User could not be added", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                             End If
 
                                         End If

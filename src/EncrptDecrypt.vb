@@ -9,12 +9,16 @@ Public Class EncrptDecrypt
     Dim decftp As String = AppDomain.CurrentDomain.BaseDirectory & "UserDetails_dec.dat"
 
     Public Function Encrypt_File() As String
-        Using cipher As Aes = Aes.Create()
-            Dim data As Byte() = File.ReadAllBytes(plainftp)
-            Dim encrypted As Byte() = cipher.CreateEncryptor(key, cipher.IV).TransformFinalBlock(data, 0, data.Length)
-            File.WriteAllBytes(encftp, cipher.IV.Concat(encrypted).ToArray())
-        End Using
-        File.Delete(plainftp)
+        Try
+            Using cipher As Aes = Aes.Create()
+                Dim data As Byte() = File.ReadAllBytes(plainftp)
+                Dim encrypted As Byte() = cipher.CreateEncryptor(key, cipher.IV).TransformFinalBlock(data, 0, data.Length)
+                File.WriteAllBytes(encftp, cipher.IV.Concat(encrypted).ToArray())
+            End Using
+        Finally
+            ' The plain file goes even when encryption fails, so no password stays readable.
+            File.Delete(plainftp)
+        End Try
         Return "1"
     End Function
 

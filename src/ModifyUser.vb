@@ -38,6 +38,8 @@ Public Class ModifyUser
                     MessageBox.Show("Password changed Successfully", "Info")
                     log.CreateLogFile("Modify User : ", "INFO : Password changed Successfully")
                     Me.Close()
+                Else
+                    MessageBox.Show("Password could not be changed", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             End If
         Catch ex As Exception

@@ -53,6 +53,15 @@ Public Class JobTests
                            frm.Okbtn.PerformClick()
                            Assert.Equal("Confirm Password does not match", frm.conpassworderrorlbl.Text)
                            Assert.True(frm.Visible)
+                           ' A user file that cannot be written: the plain copy must not stay behind.
+                           Directory.CreateDirectory(Dir & "UserDetails.dat")
+                           Try
+                               frm.conpasswordtxt.Text = "Secret_12"
+                               ClickAndAnswer(frm.Okbtn, "Error", Sub(m) m.Close())
+                               Assert.False(File.Exists(Dir & "UD.dat"))
+                           Finally
+                               Directory.Delete(Dir & "UserDetails.dat")
+                           End Try
                            frm.closebtn.PerformClick()
                        End Sub)
         Assert.False(File.Exists(Dir & "UserDetails.dat"))
@@ -84,6 +93,15 @@ Public Class JobTests
                        Sub(f)
                            Assert.Equal("admin1", DirectCast(f, UserMgmt).Usernamelbl.Text)
                            Assert.True(DirectCast(f, UserMgmt).Modifybtn.Visible)
+                           Assert.False(File.Exists(Dir & "UserDetails_dec.dat"))
+                           f.Dispose()
+                       End Sub)
+        ' A row with more than five fields keeps the first five.
+        File.WriteAllText(Dir & "UD.dat", "admin2,Secret_12,a,b,c,d")
+        Call New EncrptDecrypt().Encrypt_File()
+        ClickAndAnswer(main.UserMgmtbtn, "UserManagement",
+                       Sub(f)
+                           Assert.Equal("admin2", DirectCast(f, UserMgmt).Usernamelbl.Text)
                            Assert.False(File.Exists(Dir & "UserDetails_dec.dat"))
                            f.Dispose()
                        End Sub)
