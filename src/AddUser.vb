@@ -13,7 +13,7 @@ Public Class AddUser
     Dim PwdRegex As Regex = New Regex("^[a-zA-Z0-9_-]{8,10}$")
     Dim userform As UserMgmt = New UserMgmt()
     Dim log As Logger = New Logger()
-    Dim strsrcftp As String = ""
+    Dim plainPath As String = ""
     Dim kcvval As String
     Dim logval As String
 
@@ -24,7 +24,7 @@ Public Class AddUser
         Dim encrypt As EncrptDecrypt = New EncrptDecrypt()
 
         Try
-            strsrcftp = AppDomain.CurrentDomain.BaseDirectory & "UD.dat"
+            plainPath = AppDomain.CurrentDomain.BaseDirectory & "UD.dat"
 
 
             ' Regex used to varify if username matchs with criteria
@@ -47,10 +47,10 @@ Public Class AddUser
                                         Else
                                             ' An existing UD.dat is deleted first, then the new
                                             ' credentials are written and encrypted.
-                                            If File.Exists(strsrcftp) Then
-                                                File.Delete(strsrcftp)
+                                            If File.Exists(plainPath) Then
+                                                File.Delete(plainPath)
                                             End If
-                                            Dim fs As FileStream = New FileStream(strsrcftp, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
+                                            Dim fs As FileStream = New FileStream(plainPath, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
                                             Using sw As StreamWriter = New StreamWriter(fs)
                                                 ' The content is stored as "username,password".
                                                 ' Neither regex allows a comma, so the first comma

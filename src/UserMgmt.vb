@@ -4,8 +4,8 @@ Public Class UserMgmt
     ''' <summary>
     ''' Path of the decrypted plain-text copy, which is read below and then deleted.
     ''' </summary>
-    Dim strsrcftp As String = AppDomain.CurrentDomain.BaseDirectory + "UserDetails_dec.dat"
-    Dim decftp As String = AppDomain.CurrentDomain.BaseDirectory + "UserDetails.dat"
+    Dim decryptedPath As String = AppDomain.CurrentDomain.BaseDirectory + "UserDetails_dec.dat"
+    Dim encryptedPath As String = AppDomain.CurrentDomain.BaseDirectory + "UserDetails.dat"
     ''' <summary>
     ''' Five slots, 0 to 4. Every row refills from slot 0, so the last row read wins. Non-empty
     ''' fields after the fifth are ignored.
@@ -13,11 +13,11 @@ Public Class UserMgmt
     Dim value(4) As String
     Private Sub UserMgmt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim enc As New EncrptDecrypt
-        If System.IO.File.Exists(decftp) Then
+        If System.IO.File.Exists(encryptedPath) Then
             enc.Decrypt_File()
-            If System.IO.File.Exists(strsrcftp) Then
+            If System.IO.File.Exists(decryptedPath) Then
                 Try
-                    Using MyReader As New TextFieldParser(strsrcftp)
+                    Using MyReader As New TextFieldParser(decryptedPath)
                         MyReader.TextFieldType = FieldType.Delimited
                         MyReader.SetDelimiters(",")
                         While Not MyReader.EndOfData
@@ -45,8 +45,8 @@ Public Class UserMgmt
                 Finally
                     ' Deleted after the Using block closes the reader, so the file is no longer held
                     ' open, and in Finally, so the plain text does not stay on disk when reading fails.
-                    If IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "UserDetails_dec.dat") Then
-                        IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "UserDetails_dec.dat")
+                    If IO.File.Exists(decryptedPath) Then
+                        IO.File.Delete(decryptedPath)
                     End If
                 End Try
                 ' Both fields are required because value(1) is later passed to ModifyUser.
