@@ -61,10 +61,9 @@ Public Class AddUser
                                             ' The Using block above disposes the writer, which
                                             ' also closes the FileStream, so the file is
                                             ' complete before encryption runs.
-                                            Dim resp As String = encrypt.Encrypt_File()
                                             ' Only "1" counts as success. Any other response
                                             ' leaves this form open with an error message.
-                                            If resp = "1" Then
+                                            If encrypt.Encrypt_File() = "1" Then
                                                 MessageBox.Show("User added Successfully", "Info")
                                                 log.CreateLogFile("Add User    : ", "INFO : User added Successfully")
                                                 Me.Dispose()
